@@ -13,6 +13,10 @@ Public Class formProjectileMotionSimulator
     Private Sub formProjectileMotionSimulator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Create Physics object.
         physics = New Physics(nudInitialHeight.Value, nudInitialVelocity.Value, nudAngle.Value)
+        showResults() ' Show the results of the default inputs.
+
+        ' Create the Windows speech voice.
+        SAPI = CreateObject("SAPI.SpVoice")
 
         path = New Rectangle(1) {} ' Initialize path array with 2 elements.
         n = 0 ' Set path array to first element.
@@ -70,6 +74,7 @@ Public Class formProjectileMotionSimulator
 
     Private Sub btnCompute_Click(sender As Object, e As EventArgs) Handles btnCompute.Click
         physics = New Physics(nudInitialHeight.Value, nudInitialVelocity.Value, nudAngle.Value) ' Create new Physics object with values provided from UI.
+        showResults() ' Show the results of the new inputs.
 
         path = New Rectangle(1) {} ' Set path array size to 2 elements.
         n = 0 ' Set n to 0 to mark the start of the Physics object array.
@@ -108,6 +113,35 @@ Public Class formProjectileMotionSimulator
     ''' Any input change makes the computed flight stale, so Compute must run before Simulate is
     ''' allowed again.
     ''' </summary>
+    ''' <summary>
+    ''' Paints the ground, the path so far and the ball each time Refresh is called.
+    ''' </summary>
+    Private Sub formProjectileMotionSimulator_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+        ' Fill the ground from pixel row 460, where the y scale starts, to the bottom.
+        ground = New Rectangle(0, 460, ClientSize.Width, ClientSize.Height - 460)
+        e.Graphics.FillRectangle(Brushes.ForestGreen, ground)
+
+        ' Store the current path point, then draw every point stored so far.
+        path(n) = New Rectangle(pathX, pathY, 2, 2)
+        For Each point As Rectangle In path
+            e.Graphics.FillRectangle(Brushes.White, point)
+        Next
+
+        ' Draw the ball with its top-left corner at the ball coordinates.
+        ball = New Rectangle(ballX, ballY, 10, 10)
+        e.Graphics.FillEllipse(Brushes.Red, ball)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the Physics results, rounded to two decimals, in the labels at the foot of the window.
+    ''' </summary>
+    Private Sub showResults()
+        lblTimeFinal.Text = "Final Time: " & Math.Round(physics.getTimeFinal(), 2) & " s"
+        lblDistanceTravelled.Text = "Distance Travelled: " & Math.Round(physics.getDistanceTravelled(), 2) & " m"
+        lblHeightMax.Text = "Maximum Height: " & Math.Round(physics.getHeightMax(), 2) & " m"
+        lblVelocityFinal.Text = "Final Velocity: " & Math.Round(physics.getVelocityFinal(), 2) & " m/s"
+    End Sub
+
     Private Sub nudInitialHeight_ValueChanged(sender As Object, e As EventArgs) Handles nudInitialHeight.ValueChanged
         btnCompute.Enabled = True ' Enable compute button.
         btnSimulate.Enabled = False ' Disable (grey-out) simulation button.
