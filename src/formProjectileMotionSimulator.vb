@@ -110,10 +110,6 @@ Public Class formProjectileMotionSimulator
     End Sub
 
     ''' <summary>
-    ''' Any input change makes the computed flight stale, so Compute must run before Simulate is
-    ''' allowed again.
-    ''' </summary>
-    ''' <summary>
     ''' Paints the ground, the path so far and the ball each time Refresh is called.
     ''' </summary>
     Private Sub formProjectileMotionSimulator_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
@@ -142,6 +138,10 @@ Public Class formProjectileMotionSimulator
         lblVelocityFinal.Text = "Final Velocity: " & Math.Round(physics.getVelocityFinal(), 2) & " m/s"
     End Sub
 
+    ''' <summary>
+    ''' Any input change makes the computed flight stale, so Compute must run before Simulate is
+    ''' allowed again.
+    ''' </summary>
     Private Sub nudInitialHeight_ValueChanged(sender As Object, e As EventArgs) Handles nudInitialHeight.ValueChanged
         btnCompute.Enabled = True ' Enable compute button.
         btnSimulate.Enabled = False ' Disable (grey-out) simulation button.
