@@ -18,14 +18,19 @@ Public Class FormTests
         form.nudAngle.Value = a
     End Sub
 
+    ' What the form draws in its client area.
+    Private Function Picture(form As formProjectileMotionSimulator) As Bitmap
+        Picture = New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
+        form.DrawToBitmap(Picture, New Rectangle(Point.Empty, form.ClientSize))
+    End Function
+
     ' White path pixels in the sky, below the buttons and above the ground row 460.
     Private Function PathPixels(form As formProjectileMotionSimulator) As Integer
         Dim count = 0
-        Using picture As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
-            form.DrawToBitmap(picture, New Rectangle(Point.Empty, form.ClientSize))
+        Using drawn = Picture(form)
             For y = 150 To 459
                 For x = 0 To 600
-                    If picture.GetPixel(x, y).ToArgb() = Color.White.ToArgb() Then count += 1
+                    If drawn.GetPixel(x, y).ToArgb() = Color.White.ToArgb() Then count += 1
                 Next
             Next
         End Using
@@ -87,10 +92,9 @@ Public Class FormTests
             Assert.True(form.btnSimulate.Enabled)
 
             ' 49.12 m lands the ball's centre near x 496, just above the ground row 460.
-            Using picture As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
-                form.DrawToBitmap(picture, New Rectangle(Point.Empty, form.ClientSize))
-                Assert.Equal(Color.Red.ToArgb(), picture.GetPixel(496, 455).ToArgb())
-                Assert.NotEqual(Color.Red.ToArgb(), picture.GetPixel(5, 355).ToArgb())
+            Using drawn = Picture(form)
+                Assert.Equal(Color.Red.ToArgb(), drawn.GetPixel(496, 455).ToArgb())
+                Assert.NotEqual(Color.Red.ToArgb(), drawn.GetPixel(5, 355).ToArgb())
             End Using
             ' About 140 steps of the flight, each a 2 x 2 point.
             Assert.InRange(PathPixels(form), 400, 600)
